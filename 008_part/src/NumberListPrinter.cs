@@ -1,0 +1,27 @@
+using System;
+using System.Collections;
+
+class NumberListPrinter
+{
+    static void Main(string[] args)
+    {
+        ArrayList l = new ArrayList();
+        string n;
+        while (true)
+        {
+            n = Console.ReadLine();
+            // ReadLine returns null at end of input; an empty line also stops reading.
+            if (string.IsNullOrEmpty(n))
+                break;
+            int v = int.Parse(n);
+            l.Add(v);
+        }
+        foreach (object o in l)
+        {
+            int t = (int)o;
+            Console.WriteLine(t);
+        }
+        // Waits for Enter so the console stays open.
+        Console.ReadLine();
+    }
+}
