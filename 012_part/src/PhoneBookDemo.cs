@@ -41,18 +41,18 @@ class PhoneBookDemo
 {
     static void Main(string[] args)
     {
-        DenwaList bangou = new DenwaList();
-        bangou.AddDenwa(new DenwaCho("見本太郎","11-1111-1111"));
-        bangou.AddDenwa(new DenwaCho("見本次郎","22-2222-2222"));
-        bangou.AddDenwa(new DenwaCho("見本花子","33-3333-3333"));
+        DenwaList denwas = new DenwaList();
+        denwas.AddDenwa(new DenwaCho("見本太郎","11-1111-1111"));
+        denwas.AddDenwa(new DenwaCho("見本次郎","22-2222-2222"));
+        denwas.AddDenwa(new DenwaCho("見本花子","33-3333-3333"));
 
         // The foreach casts each element to DenwaCho, and changing the list during the loop makes
         // the enumerator throw.
-        foreach( DenwaCho teh in bangou ){
-            System.Console.WriteLine(teh.name+"："+teh.number);
+        foreach( DenwaCho den in denwas ){
+            System.Console.WriteLine(den.name+"："+den.number);
         }
 
-        System.Console.WriteLine(bangou.DenwaCount+"件のオブジェクトがあります。");
+        System.Console.WriteLine(denwas.DenwaCount+"件のオブジェクトがあります。");
 
         // Keeps the console window open until Enter is pressed.
         System.Console.ReadLine();
