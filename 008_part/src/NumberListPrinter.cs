@@ -6,14 +6,14 @@ class NumberListPrinter
     static void Main(string[] args)
     {
         ArrayList l = new ArrayList();
-        string n;
+        string line;
         while (true)
         {
-            n = Console.ReadLine();
+            line = Console.ReadLine();
             // ReadLine returns null at end of input; an empty line also stops reading.
-            if (string.IsNullOrEmpty(n))
+            if (string.IsNullOrEmpty(line))
                 break;
-            int v = int.Parse(n);
+            int v = int.Parse(line);
             l.Add(v);
         }
         foreach (object o in l)
