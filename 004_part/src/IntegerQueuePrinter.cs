@@ -15,7 +15,7 @@ class IntegerQueuePrinter
             int x = int.Parse(line);
             queue.Enqueue(x);
         }
-        while (queue.Count > 0) Console.WriteLine(((int)queue.Dequeue()));
+        while (queue.Count > 0) Console.WriteLine((int)queue.Dequeue());
         Console.ReadLine();
     }
 }
